@@ -1,6 +1,6 @@
 # make test: builds the program, the stand-ins of stubs/ and the tests, then runs the tests.
 # make run: starts the program under Mono on the display in $DISPLAY.
-RUNNER = $(HOME)/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+RUNNER = $(or $(NUGET_PACKAGES),$(HOME)/.nuget/packages)/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 RUNKEY = .mono/registry/CurrentUser/software/microsoft/windows/currentversion/run
 
 stubs: stubs/user32.c
