@@ -27,22 +27,20 @@ unsigned int GetWindowThreadProcessId(unsigned long window, unsigned int *proces
 	unsigned int childCount, pid = 0;
 	if (!display && !(display = XOpenDisplay(NULL)))
 		window = None;
-	if (window != None)
+	else
 		pidAtom = XInternAtom(display, "_NET_WM_PID", False);
-	while (window != None && pid == 0) {
+	while (window != None) {
 		data = NULL;
 		if (XGetWindowProperty(display, window, pidAtom, 0, 1, False, XA_CARDINAL, &type, &format,
 				&count, &after, &data) == Success && data != NULL && count == 1)
 			pid = (unsigned int)*(unsigned long *)data;
 		if (data != NULL)
 			XFree(data);
-		if (pid == 0 && XQueryTree(display, window, &root, &parent, &children, &childCount)) {
-			if (children != NULL)
-				XFree(children);
-			window = parent == root ? None : parent;
-		} else if (pid == 0) {
-			window = None;
-		}
+		if (pid != 0 || !XQueryTree(display, window, &root, &parent, &children, &childCount))
+			break;
+		if (children != NULL)
+			XFree(children);
+		window = parent == root ? None : parent;
 	}
 	if (processId != NULL)
 		*processId = pid;
