@@ -10,7 +10,7 @@ Class CommandLink : Inherits Button
 			' keep a plain button.
 			If System.Environment.OSVersion.Version.Major > 5 Then
 				'Add BS_COMMANDLINK style
-				cp.Style = cp.Style Or &HF
+				cp.Style = cp.Style Or &HE
 			End If
 			Return cp
 		End Get
