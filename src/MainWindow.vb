@@ -11,7 +11,7 @@ Partial Class MainWindow
 
 #Region " Eventos del Formulario "
 	Public Sub Timer_Tick() Handles Timer.Tick
-		If Me.rbExclude.Checked() Then
+		If Me.rbExclude.Checked Then
 			' Items are keyed by full executable path, so this compares the foreground program's
 			' path.
 			If Not lvApps.Items.ContainsKey(NativeMethods.GetActiveWindowFilePath()) Then
@@ -26,7 +26,7 @@ Partial Class MainWindow
 
 	Public Sub TrayIcon_Click() Handles TrayIcon.Click
 		Me.Show() : Me.WindowState = FormWindowState.Normal
-		Me.Size = New Point(389, 216)
+		Me.Size = New Size(389, 216)
 		' Saving pauses while the window is open; hiding it resumes the timer.
 		Me.Timer.Enabled = False : Me.TrayIcon.Visible = False
 	End Sub
