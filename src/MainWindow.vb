@@ -75,18 +75,12 @@ Partial Class MainWindow
 		bRemove.Enabled = (lvApps.SelectedItems.Count = 1)
 	End Sub
 
-	Private Sub clHide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles clHide.Click
-	End Sub
-
 	Public Sub clHide_Click() Handles clHide.Click 'ocultar mi programa de manera elegante
 		Me.Hide() : Me.Timer.Enabled = True : Me.TrayIcon.Visible = True
 	End Sub
 
 	Public Sub clExit_Click() Handles clExit.Click
 		Me.Close()
-	End Sub
-
-	Private Sub clExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles clExit.Click
 	End Sub
 
 	Public Sub bAdd_Click() Handles bAdd.Click
